@@ -23,7 +23,7 @@ Module Language
     ''' Starts at 0, so texts come out in Czech until SetLocalLanguage or the LanguageIndex setter
     ''' changes it.
     ''' </summary>
-    Private _LanguageIndex As Integer = 0
+    Private _LanguageIndex As Integer = CZ
 
     '--------------- Nastavení jazyka: -----------
     Property LanguageIndex() As Integer
