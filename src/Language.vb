@@ -568,12 +568,11 @@ Module Language
     Public Sub SetLocalLanguage()
         'ptám se na lokální kulturu v počítači a podle ní nastavuji vybraný jazyk programu, čeština, němčina, angličtina
 
-        Dim CurrentCulture As String = CultureInfo.CurrentCulture.Name
         ' CultureInfo.CurrentCulture follows the Windows regional format setting, not the display
         ' language. The names must match exactly, so neutral or unlisted cultures such as "de" or
         ' "de-BE" fall to English. Calling this overwrites any index set earlier through
         ' LanguageIndex.
-        Select Case CurrentCulture
+        Select Case CultureInfo.CurrentCulture.Name
             ' Slovak systems get the Czech texts.
             Case "cs-CZ", "sk-SK"
                 _LanguageIndex = CZ
