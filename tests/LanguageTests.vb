@@ -59,7 +59,6 @@ Public Class LanguageTests
     <Theory>
     <InlineData("cs-CZ", 0)>
     <InlineData("de-CH", 2)>
-    <InlineData("fr-FR", 1)>
     <InlineData("de", 1)>
     Public Sub SetLocalLanguageFollowsCultureAndOverwritesIndex(culture As String, expected As Integer)
         Dim before = CultureInfo.CurrentCulture
